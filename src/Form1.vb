@@ -112,14 +112,14 @@ Public Class Form1
         Else
             mylong = Val(malongDEG.Text)
         End If
-        mylat = mylat + Val(CDbl(malatMIN.Text) / 60)
+        mylat = mylat + If(mylatNS.Text = "S", -1, 1) * Val(CDbl(malatMIN.Text) / 60)
         mylat2 = Math.Round(mylat, 2)
-        mylong = mylong + Val(CDbl(malongMIN.Text) / 60)
+        mylong = mylong + If(mylongEO.Text = "E", -1, 1) * Val(CDbl(malongMIN.Text) / 60)
         mylong2 = Math.Round(mylong, 2)
 
         M0 = Val(ComboMois.Text)
         D6 = Val(ComboJour.Text)
-        Freq = Val(ComboFREQ.Text)
+        Freq = Val(Replace(ComboFREQ.Text, ",", "."))
         If malatMIN.Text = "" Then Exit Sub
         ' Index n must match the n-th entry of LEPAYS.Items in the designer. Index 0, the
         ' manual-entry item, falls to the Else branch.
@@ -251,9 +251,9 @@ Public Class Form1
             Else
                 sonlong = Val(sonlongDEG.Text)
             End If
-            sonlat = sonlat + Val(CDbl(sonlatMIN.Text) / 60)
+            sonlat = sonlat + If(sonlatNS.Text = "S", -1, 1) * Val(CDbl(sonlatMIN.Text) / 60)
             sonlat2 = Math.Round(sonlat, 2)
-            sonlong = sonlong + Val(CDbl(sonlongMIN.Text) / 60)
+            sonlong = sonlong + If(sonlongEO.Text = "E", -1, 1) * Val(CDbl(sonlongMIN.Text) / 60)
             sonlong2 = Math.Round(sonlong, 2)
         End If
 
@@ -373,7 +373,7 @@ L4:
 L5:
                 ' D becomes the longitude difference from the distant station, in radians.
                 D = -Math.Atan(D / Math.Sqrt(-D * D + 1)) + 1.5708
-                W0 = W2 + Math.Sign(Math.Sin(mylong - sonlong)) * D
+                W0 = sonlong + Math.Sign(Math.Sin(mylong - sonlong)) * D
                 ' Wraps W0 into 0 <= W0 < 2π.
                 If W0 >= 0 Then GoTo L6
                 W0 += P1
@@ -445,9 +445,9 @@ L16:
                 ' 9.65, before the corrections below.
                 G2 = (1 + tSFI / 250) * M9 * Math.Sqrt(6 + 58 * Math.Sqrt(G0))
                 G2 = G2 * (1 - 0.1 * Math.Exp((K9 - 24) / 3))
-                ' The factor is 1.0 when Sign(L1)*Sign(L2) is 1, 1.1 when it is 0 and 1.2 when it
-                ' is -1. These L1 and L2 are the Double fields, not the labels.
-                G2 = G2 * (1 + (1 - Math.Sign(L1) * Math.Sign(L2)) * 0.1)
+                ' The factor is 1.0 when both stations lie in one hemisphere, 1.1 when one is on the
+                ' equator and 1.2 when the path crosses it.
+                G2 = G2 * (1 + (1 - Math.Sign(mylat) * Math.Sign(sonlat)) * 0.1)
                 ' Multiplies by 0.8 when |Sin(L0)| exceeds Cos(L0), that is beyond 45 degrees of
                 ' latitude. It multiplies by 0.9 at exactly 45 degrees and by 1 otherwise.
                 G2 = G2 * (1 - 0.1 * (1 + Math.Sign(Math.Abs(Math.Sin(L0)) - Math.Cos(L0))))
