@@ -18,7 +18,7 @@ Namespace Microsoft.WindowsCE.Forms
             End Get
             Set(ByVal value As Boolean)
                 _visible = value
-                If value Then Console.Error.WriteLine(Caption & " " & Text)
+                If value Then Console.Error.WriteLine((Caption & " " & Text).Trim())
             End Set
         End Property
     End Class
