@@ -1,0 +1,78 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test in its own empty working directory, so NORLARIOConfig.txt never leaks, and
+''' drives Form1 as a user would: shown, controls set, buttons and menu items clicked.
+''' </summary>
+Public MustInherit Class FormTestBase
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+    Private ReadOnly startFolder As String = Environment.CurrentDirectory
+    Private ReadOnly forms As New List(Of Form)
+
+    Protected Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+    End Sub
+
+    Protected Function StartForm() As Form1
+        Dim f As New Form1()
+        forms.Add(f)
+        f.Show()
+        Return f
+    End Function
+
+    Protected Shared Sub Choose(ByVal box As ComboBox, ByVal item As String)
+        box.SelectedIndex = box.Items.IndexOf(item)
+    End Sub
+
+    Protected Shared Sub SetOwn(ByVal f As Form1, ByVal latDeg As String, ByVal latMin As String, ByVal ns As String, ByVal longDeg As String, ByVal longMin As String, ByVal eo As String)
+        f.malatDEG.Text = latDeg
+        f.malatMIN.Text = latMin
+        Choose(f.mylatNS, ns)
+        f.malongDEG.Text = longDeg
+        f.malongMIN.Text = longMin
+        Choose(f.mylongEO, eo)
+    End Sub
+
+    Protected Shared Sub SetDistant(ByVal f As Form1, ByVal latDeg As String, ByVal latMin As String, ByVal ns As String, ByVal longDeg As String, ByVal longMin As String, ByVal eo As String)
+        f.LEPAYS.SelectedIndex = 0
+        f.sonlatDEG.Text = latDeg
+        f.sonlatMIN.Text = latMin
+        Choose(f.sonlatNS, ns)
+        f.sonlongDEG.Text = longDeg
+        f.sonlongMIN.Text = longMin
+        Choose(f.sonlongEO, eo)
+    End Sub
+
+    ''' <summary>The 24 hourly MUF rows, hour 0 first, as the two lists show them.</summary>
+    Protected Shared Function Rows(ByVal f As Form1) As List(Of String)
+        Dim all As New List(Of String)
+        For Each item As Object In f.ListBox1.Items
+            all.Add(CStr(item))
+        Next
+        For Each item As Object In f.ListBox2.Items
+            all.Add(CStr(item))
+        Next
+        Return all
+    End Function
+
+    ''' <summary>Great-circle distance (km) and initial bearing (degrees from north, clockwise) on
+    ''' the sphere of circumference 40076.59 km, from signed degrees with east positive.</summary>
+    Protected Shared Sub GreatCircle(ByVal lat1 As Double, ByVal lon1 As Double, ByVal lat2 As Double, ByVal lon2 As Double, ByRef km As Double, ByRef bearing As Double)
+        Dim r = Math.PI / 180
+        Dim h = Math.Sin((lat2 - lat1) * r / 2) ^ 2 + Math.Cos(lat1 * r) * Math.Cos(lat2 * r) * Math.Sin((lon2 - lon1) * r / 2) ^ 2
+        km = 2 * Math.Asin(Math.Sqrt(h)) * 40076.59 / (2 * Math.PI)
+        bearing = Math.Atan2(Math.Sin((lon2 - lon1) * r) * Math.Cos(lat2 * r), Math.Cos(lat1 * r) * Math.Sin(lat2 * r) - Math.Sin(lat1 * r) * Math.Cos(lat2 * r) * Math.Cos((lon2 - lon1) * r)) / r
+        If bearing < 0 Then bearing += 360
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In forms
+            f.Dispose()
+        Next
+        Environment.CurrentDirectory = startFolder
+        IO.Directory.Delete(Folder, True)
+    End Sub
+End Class
