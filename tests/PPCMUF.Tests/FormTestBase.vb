@@ -27,23 +27,19 @@ Public MustInherit Class FormTestBase
         box.SelectedIndex = box.Items.IndexOf(item)
     End Sub
 
-    Protected Shared Sub SetOwn(ByVal f As Form1, ByVal latDeg As String, ByVal latMin As String, ByVal ns As String, ByVal longDeg As String, ByVal longMin As String, ByVal eo As String)
-        f.malatDEG.Text = latDeg
-        f.malatMIN.Text = latMin
-        Choose(f.mylatNS, ns)
-        f.malongDEG.Text = longDeg
-        f.malongMIN.Text = longMin
-        Choose(f.mylongEO, eo)
+    Protected Shared Sub SetOwn(ByVal f As Form1, ByVal ParamArray degMinNsDegMinEo() As String)
+        Fill({f.malatDEG, f.malatMIN, f.mylatNS, f.malongDEG, f.malongMIN, f.mylongEO}, degMinNsDegMinEo)
     End Sub
 
-    Protected Shared Sub SetDistant(ByVal f As Form1, ByVal latDeg As String, ByVal latMin As String, ByVal ns As String, ByVal longDeg As String, ByVal longMin As String, ByVal eo As String)
+    Protected Shared Sub SetDistant(ByVal f As Form1, ByVal ParamArray degMinNsDegMinEo() As String)
         f.LEPAYS.SelectedIndex = 0
-        f.sonlatDEG.Text = latDeg
-        f.sonlatMIN.Text = latMin
-        Choose(f.sonlatNS, ns)
-        f.sonlongDEG.Text = longDeg
-        f.sonlongMIN.Text = longMin
-        Choose(f.sonlongEO, eo)
+        Fill({f.sonlatDEG, f.sonlatMIN, f.sonlatNS, f.sonlongDEG, f.sonlongMIN, f.sonlongEO}, degMinNsDegMinEo)
+    End Sub
+
+    Private Shared Sub Fill(ByVal boxes As Control(), ByVal values As String())
+        For i = 0 To boxes.Length - 1
+            If TypeOf boxes(i) Is ComboBox Then Choose(boxes(i), values(i)) Else boxes(i).Text = values(i)
+        Next
     End Sub
 
     ''' <summary>The 24 hourly MUF rows, hour 0 first, as the two lists show them.</summary>
