@@ -122,6 +122,21 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SoftKeyboardOpensOnACoordinateBoxAndClosesOnARegion()
+        Dim f = StartForm()
+        Dim boxes = {f.malatDEG, f.malatMIN, f.malongDEG, f.malongMIN, f.sonlatDEG, f.sonlatMIN, f.sonlongDEG, f.sonlongMIN}
+        Dim onGotFocus = GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+
+        For Each box In boxes
+            Choose(f.LEPAYS, "Chile CE")
+            Assert.False(f.Clavier.Enabled, box.Name)
+            f.LEPAYS.SelectedIndex = 0
+            onGotFocus.Invoke(box, New Object() {EventArgs.Empty})
+            Assert.True(f.Clavier.Enabled, box.Name)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub LanguageMenuSwitchesTheTexts()
         Dim f = StartForm()
         SetOwn(f, "48", "51", "N", "2", "20", "E")

@@ -41,6 +41,26 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub MonthAndDaySetTheLengthOfTheHighMufDay()
+        Dim f = StartForm()
+        SetOwn(f, "60", "10", "N", "24", "56", "E")
+        Choose(f.LEPAYS, "Finland OH")
+        Dim highHours As New List(Of Integer)
+        For Each mois In {"6", "12"}
+            Choose(f.ComboMois, mois)
+            Choose(f.ComboJour, "21")
+            f.Button1.PerformClick()
+            Dim muf = Rows(f).ConvertAll(Function(r) Val(r))
+            highHours.Add(muf.FindAll(Function(m) m > (muf.Min() + muf.Max()) / 2).Count)
+            f.Button2.PerformClick()
+        Next
+
+        ' At 60 degrees north the sun is up about 19 hours on 21 June and about 6 on 21
+        ' December, so many more hours lie in the upper half of June's MUF curve.
+        Assert.True(highHours(0) >= highHours(1) + 4, String.Join(" ", highHours))
+    End Sub
+
+    <Fact>
     Public Sub PathAcrossTheEquatorRaisesTheMufByAFifth()
         Dim f = StartForm()
         Dim muf As New List(Of List(Of Double))
