@@ -42,6 +42,11 @@ Public MustInherit Class FormTestBase
         Next
     End Sub
 
+    ''' <summary>Raises a control's event as the toolkit would, through its protected On... method.</summary>
+    Protected Shared Sub Raise(ByVal box As Control, ByVal onEvent As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, New Object() {e})
+    End Sub
+
     ''' <summary>The 24 hourly MUF rows, hour 0 first, as the two lists show them.</summary>
     Protected Shared Function Rows(ByVal f As Form1) As List(Of String)
         Dim all As New List(Of String)

@@ -101,7 +101,6 @@ Public Class JobTests
                      (f.malongDEG, "179", "180", f.NotificationLong), (f.sonlongDEG, "179", "180", f.NotificationLong),
                      (f.malatMIN, "59", "60", f.NotificationMin), (f.malongMIN, "59", "60", f.NotificationMin),
                      (f.sonlatMIN, "59", "60", f.NotificationMin), (f.sonlongMIN, "59", "60", f.NotificationMin)}
-        Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
 
         For Each c In cases
             Dim box = c.Item1, notification = c.Item4
@@ -114,8 +113,8 @@ Public Class JobTests
             Assert.True(notification.Visible, box.Name)
 
             Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
-            onKeyPress.Invoke(box, New Object() {letter})
-            onKeyPress.Invoke(box, New Object() {digit})
+            Raise(box, "OnKeyPress", letter)
+            Raise(box, "OnKeyPress", digit)
             Assert.True(letter.Handled, box.Name)
             Assert.False(digit.Handled, box.Name)
         Next
@@ -125,13 +124,12 @@ Public Class JobTests
     Public Sub SoftKeyboardOpensOnACoordinateBoxAndClosesOnARegion()
         Dim f = StartForm()
         Dim boxes = {f.malatDEG, f.malatMIN, f.malongDEG, f.malongMIN, f.sonlatDEG, f.sonlatMIN, f.sonlongDEG, f.sonlongMIN}
-        Dim onGotFocus = GetType(Control).GetMethod("OnGotFocus", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
 
         For Each box In boxes
             Choose(f.LEPAYS, "Chile CE")
             Assert.False(f.Clavier.Enabled, box.Name)
             f.LEPAYS.SelectedIndex = 0
-            onGotFocus.Invoke(box, New Object() {EventArgs.Empty})
+            Raise(box, "OnGotFocus", EventArgs.Empty)
             Assert.True(f.Clavier.Enabled, box.Name)
         Next
     End Sub
