@@ -704,10 +704,10 @@ L17:
     End Sub
 
     ''' <summary>
-    ''' Only characters that IsNumeric accepts reach the box, so '-' is blocked.
+    ''' Only Backspace and characters that IsNumeric accepts reach the box, so '-' is blocked.
     ''' </summary>
     Private Sub malatDEG_KeyPress_1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles malatDEG.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -715,7 +715,7 @@ L17:
     End Sub
 
     Private Sub malatMIN_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles malatMIN.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -723,7 +723,7 @@ L17:
     End Sub
 
     Private Sub malongDEG_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles malongDEG.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -731,7 +731,7 @@ L17:
     End Sub
 
     Private Sub malongMIN_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles malongMIN.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -739,7 +739,7 @@ L17:
     End Sub
 
     Private Sub sonlatDEG_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sonlatDEG.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -747,7 +747,7 @@ L17:
     End Sub
 
     Private Sub sonlatMIN_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sonlatMIN.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -755,7 +755,7 @@ L17:
     End Sub
 
     Private Sub sonlongDEG_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sonlongDEG.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True
@@ -763,7 +763,7 @@ L17:
     End Sub
 
     Private Sub sonlongMIN_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles sonlongMIN.KeyPress
-        If IsNumeric(e.KeyChar) = True Then
+        If IsNumeric(e.KeyChar) = True Or e.KeyChar = ControlChars.Back Then
             e.Handled = False
         Else
             e.Handled = True

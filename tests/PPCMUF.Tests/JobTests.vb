@@ -95,7 +95,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub InputChecksClearOutOfRangeValuesAndRefuseLetters()
+    Public Sub InputChecksClearOutOfRangeValuesAndRefuseLettersButNotBackspace()
         Dim f = StartForm()
         Dim cases = {(f.malatDEG, "89", "90", f.NotificationLat), (f.sonlatDEG, "89", "90", f.NotificationLat),
                      (f.malongDEG, "179", "180", f.NotificationLong), (f.sonlongDEG, "179", "180", f.NotificationLong),
@@ -112,11 +112,13 @@ Public Class JobTests
             Assert.Equal("", box.Text)
             Assert.True(notification.Visible, box.Name)
 
-            Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c)
+            Dim letter As New KeyPressEventArgs("a"c), digit As New KeyPressEventArgs("7"c), backspace As New KeyPressEventArgs(ControlChars.Back)
             Raise(box, "OnKeyPress", letter)
             Raise(box, "OnKeyPress", digit)
+            Raise(box, "OnKeyPress", backspace)
             Assert.True(letter.Handled, box.Name)
             Assert.False(digit.Handled, box.Name)
+            Assert.False(backspace.Handled, box.Name)
         Next
     End Sub
 
