@@ -112,9 +112,9 @@ Public Class Form1
         Else
             mylong = Val(malongDEG.Text)
         End If
-        mylat = mylat + If(mylatNS.Text = "S", -1, 1) * Val(CDbl(malatMIN.Text) / 60)
+        mylat = mylat + If(mylatNS.Text = "S", -1, 1) * CDbl(malatMIN.Text) / 60
         mylat2 = Math.Round(mylat, 2)
-        mylong = mylong + If(mylongEO.Text = "E", -1, 1) * Val(CDbl(malongMIN.Text) / 60)
+        mylong = mylong + If(mylongEO.Text = "E", -1, 1) * CDbl(malongMIN.Text) / 60
         mylong2 = Math.Round(mylong, 2)
 
         M0 = Val(ComboMois.Text)
@@ -251,9 +251,9 @@ Public Class Form1
             Else
                 sonlong = Val(sonlongDEG.Text)
             End If
-            sonlat = sonlat + If(sonlatNS.Text = "S", -1, 1) * Val(CDbl(sonlatMIN.Text) / 60)
+            sonlat = sonlat + If(sonlatNS.Text = "S", -1, 1) * CDbl(sonlatMIN.Text) / 60
             sonlat2 = Math.Round(sonlat, 2)
-            sonlong = sonlong + If(sonlongEO.Text = "E", -1, 1) * Val(CDbl(sonlongMIN.Text) / 60)
+            sonlong = sonlong + If(sonlongEO.Text = "E", -1, 1) * CDbl(sonlongMIN.Text) / 60
             sonlong2 = Math.Round(sonlong, 2)
         End If
 
