@@ -36,16 +36,10 @@ Public Class Form1
     Private K1 As Double
     Private P As Double
     Private Q As Double
-    Private AA As Double
     Private AAA As Double
-    Private B As Double
     Private C As Double
     Private D As Double
-    Private SGN As Double
-    Private SGN1 As Double
     Private W0 As Double
-    Private W1 As Double
-    Private W2 As Double
     Private P0 As Double
     Private P1 As Double
     Private L0 As Double
@@ -64,11 +58,7 @@ Public Class Form1
     Private G9 As Double
     Private U As Double
     Private G2 As Double
-    Private L1 As Double
-    Private L2 As Double
     Private U1 As Double
-    Private N6 As Double
-    Private NNN As Double
 
 
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
