@@ -471,16 +471,16 @@ L12:
                 J9 = G2
 L17:
             Next K1
-            Dim String3 As String
+            Dim Star As String
             ' Hours 0-11 go to ListBox1 and 12-23 to ListBox2, in order, beside the hour columns
             ' in Label33 and Label34.
             If T5 < 12 Then
                 ' A star marks hours whose MUF is above the selected frequency.
-                If J9 > Freq Then String3 = "*" Else String3 = " "
-                ListBox1.Items.Add(Str$(Math.Round(J9, 1)) & String3)
+                If J9 > Freq Then Star = "*" Else Star = " "
+                ListBox1.Items.Add(Str$(Math.Round(J9, 1)) & Star)
             Else
-                If J9 > Freq Then String3 = "*" Else String3 = " "
-                ListBox2.Items.Add(Str$(Math.Round(J9, 1)) & String3)
+                If J9 > Freq Then Star = "*" Else Star = " "
+                ListBox2.Items.Add(Str$(Math.Round(J9, 1)) & Star)
             End If
             T5 += 1
         Loop Until T5 > 23
