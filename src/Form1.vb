@@ -536,7 +536,6 @@ L17:
         Finally
             ' Only "E" switches to English; the designer defaults are French.
             If VariableLangue = "E" Then
-                VariableLangue = "E"
                 Me.Label1.Text = "Enter your coordinates:format DD,MM/DDD,MM"
                 Me.Label10.Text = "Choose the distant area:"
                 Me.Label11.Text = "OR"
